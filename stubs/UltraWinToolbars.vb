@@ -161,8 +161,7 @@ Namespace UltraWinToolbars
                 Sub()
                     oItem.DropDownItems.Clear()
                     For Each oChild As ToolBase In CType(Tools(oTool.Key), PopupMenuTool).Tools
-                        Dim oClicked As ToolBase = oChild
-                        oItem.DropDownItems.Add(oChild.SharedProps.Caption, Nothing, Sub() RaiseEvent ToolClick(Me, New ToolClickEventArgs(oClicked)))
+                        oItem.DropDownItems.Add(oChild.SharedProps.Caption, Nothing, Sub() RaiseEvent ToolClick(Me, New ToolClickEventArgs(oChild)))
                     Next
                 End Sub
             Return oItem
@@ -172,17 +171,14 @@ Namespace UltraWinToolbars
     Public Class UltraToolbarsDockArea
         Inherits Control
 
-        Private _DockedPosition As DockedPosition
-
         Public Property ToolbarsManager As UltraToolbarsManager
         Public Property InitialResizeAreaExtent As Integer
 
         Public Property DockedPosition As DockedPosition
             Get
-                Return _DockedPosition
+                Return CType(Dock, DockedPosition)
             End Get
             Set(value As DockedPosition)
-                _DockedPosition = value
                 Dock = CType(value, DockStyle)
             End Set
         End Property
