@@ -76,11 +76,9 @@ Namespace UltraWinToolbars
             End Get
         End Property
 
-        Public Function AddTool(key As String) As ToolBase
-            Dim oTool As ToolBase = Manager.Tools(key).CreateInstance()
-            Add(oTool)
-            Return oTool
-        End Function
+        Public Sub AddTool(key As String)
+            Add(Manager.Tools(key).CreateInstance())
+        End Sub
     End Class
 
     Public Class RibbonGroup
@@ -152,8 +150,7 @@ Namespace UltraWinToolbars
         End Sub
 
         Friend Function CreateItem(oTool As ToolBase) As ToolStripItem
-            Dim oPopup As PopupMenuTool = TryCast(oTool, PopupMenuTool)
-            If oPopup Is Nothing Then
+            If TypeOf oTool IsNot PopupMenuTool Then
                 Return New ToolStripButton(oTool.SharedProps.Caption, Nothing, Sub() RaiseEvent ToolClick(Me, New ToolClickEventArgs(oTool)))
             End If
             Dim oItem As New ToolStripDropDownButton(oTool.SharedProps.Caption)
